@@ -2,7 +2,7 @@ Partial Public Class QuestionForm
     Inherits System.Windows.Forms.Form
 
 #Region "write this code your self"
-    Private Questions As New Collection
+    Friend Questions As New Collection
     Private SoundFile As New SoundFiles
     Sub New()
 

@@ -13,6 +13,8 @@ Partial Public Class QuestionForm
         Green = 2
         Red = 3
         Yellow = 4
+        ' A new question starts with the blue pieces that the designer gives each button.
+        EnterColor = Blue
     End Enum
 
 

@@ -47,7 +47,6 @@ Partial Public Class QuestionForm
     ''' Counter, GCounter and Last all start at 0 until code sets them.
     ''' </summary>
     Private Counter As Integer
-    Private Last As Integer
 
     'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()> _
