@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ' Windows Forms on one message loop: the tests take turns.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -40,12 +41,32 @@ Public Module Ui
         WhenOpen(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible), act)
     End Sub
 
+    ''' <summary>
+    ''' Runs act in the first window of type T that open() shows, and fails where act failed; a
+    ''' failing act closes that window, so that a modal open() returns.
+    ''' </summary>
+    Public Sub Within(Of T As Form)(ByVal act As Action(Of T), ByVal open As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        WhenShown(Of T)(Sub(f)
+                            Try
+                                act(f)
+                            Catch ex As Exception
+                                failure = ExceptionDispatchInfo.Capture(ex)
+                                f.Close()
+                            End Try
+                        End Sub)
+        open()
+        failure?.Throw()
+    End Sub
+
     ''' <summary>Answers the next message box with the button that gives answer.</summary>
     Public Sub AnswerBox(ByVal answer As DialogResult)
         WhenOpen(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm"),
                  Sub(box As Form)
                      Boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                     box.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = answer).PerformClick()
+                     ' Mono's box gives its buttons no DialogResult; their text names it.
+                     Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = answer.ToString())
+                     If button Is Nothing Then box.Close() Else button.PerformClick()
                  End Sub)
     End Sub
 
@@ -101,6 +122,16 @@ Public Module Ui
             Next
         Next
         Return True
+    End Function
+
+    ''' <summary>Whether the three pieces of an answer label's button all show colour.</summary>
+    Public Function Coloured(ByVal f As QuestionForm, ByVal answer As Label, ByVal colour As String) As Boolean
+        Dim name = answer.Name.Replace("_Label", "")
+        Dim piece = Function(part As String) f.Controls.Find(name & part, True)(0)
+        Dim pieces = Random_questions.My.Resources.Buttons.ResourceManager
+        Return SameImage(CType(piece("_PictureBox_L"), PictureBox).Image, pieces.GetObject("L_" & colour)) AndAlso
+            SameImage(piece("_S_Back_Panel").BackgroundImage, pieces.GetObject("S_" & colour)) AndAlso
+            SameImage(CType(piece("_PictureBox_R"), PictureBox).Image, pieces.GetObject("R_" & colour))
     End Function
 
     ''' <summary>Writes a bank as the editor does: the program's data set with its schema.</summary>
