@@ -66,7 +66,9 @@ Public Class QuestionEditor
                 drv("Right_Anser") = MultiChoice_Frm.Right_Anser.Text
                 drv("Wrong_Anser") = MultiChoice_Frm.Wrong_Anser.Text
 
-                Multi_Choice_Question_DataTableBindingSource.EndEdit()
+                ' Ends the new row's own edit: the source's EndEdit may end another row's (Mono's AddNew
+                ' leaves Position where it was), and the new row would never reach the table.
+                drv.EndEdit()
                 SaveDataFile()
 
             End If
@@ -126,7 +128,7 @@ Public Class QuestionEditor
                 drv("QuestionText") = WORQ_Frm.QuestionText.Text
                 drv("IsCorrect") = WORQ_Frm.IsCorrect.Checked
 
-                RightOrwrongQuestions_DataTableBindingSource.EndEdit()
+                drv.EndEdit()
                 SaveDataFile()
 
             End If

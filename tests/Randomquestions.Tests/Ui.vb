@@ -38,7 +38,9 @@ Public Module Ui
     Private ReadOnly Armed As New List(Of Timer)
 
     Public Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        WhenOpen(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible), act)
+        ' A window's Load may let the timer in (DoEvents) before it has finished loading.
+        WhenOpen(Function() If(New Diagnostics.StackTrace().GetFrames().Any(Function(frame) frame.GetMethod().Name = "OnLoad"), Nothing,
+                               Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)), act)
     End Sub
 
     ''' <summary>
