@@ -20,7 +20,7 @@ Public Class EditorTests
         Return ReadBank(Bank).RightOrwrongQuestions_DataTable.Cast(Of QuestionDataSet.RightOrwrongQuestions_DataTableRow)().Select(Function(r) New Object() {r.QuestionText, r.IsCorrect}).ToArray()
     End Function
 
-    Private Shared Sub Fill(ByVal editor As QuestionEditor, ByVal button As ToolStripButton, ByVal q As String())
+    Private Shared Sub Fill(ByVal button As ToolStripButton, ByVal q As String())
         Within(Of FrmEditMultiChoice)(Sub(d)
                                           d.QuestionText.Text = q(0)
                                           d.Right_Anser.Text = q(1)
@@ -29,7 +29,7 @@ Public Class EditorTests
                                       End Sub, AddressOf button.PerformClick)
     End Sub
 
-    Private Shared Sub Fill(ByVal editor As QuestionEditor, ByVal button As ToolStripButton, ByVal text As String, ByVal correct As Boolean)
+    Private Shared Sub Fill(ByVal button As ToolStripButton, ByVal text As String, ByVal correct As Boolean)
         Within(Of FrmEditRightOrwrong)(Sub(d)
                                            d.QuestionText.Text = text
                                            d.IsCorrect.Checked = correct
@@ -57,7 +57,7 @@ Public Class EditorTests
     <Fact>
     Public Sub TwoChoiceQuestionsAreAddedEditedAndDeletedInTheBank()
         Dim editor = OpenEditor()
-        Fill(editor, editor.AddNewMulti, {"كم عدد أيام الأسبوع ؟", "سبعة", "خمسة"})
+        Fill(editor.AddNewMulti, {"كم عدد أيام الأسبوع ؟", "سبعة", "خمسة"})
         Assert.Equal({New String() {"ما عاصمة مصر ؟", "القاهرة", "أسوان"}, New String() {"كم عدد أيام الأسبوع ؟", "سبعة", "خمسة"}}, Choices())
 
         editor.Multi_Choice_Question_DataTableBindingSource.Position = 1
@@ -79,7 +79,7 @@ Public Class EditorTests
     <Fact>
     Public Sub TrueOrFalseQuestionsAreAddedEditedAndDeletedInTheBank()
         Dim editor = OpenEditor()
-        Fill(editor, editor.AddNewWORQ, "الحوت من الأسماك", False)
+        Fill(editor.AddNewWORQ, "الحوت من الأسماك", False)
         Assert.Equal({New Object() {"الشمس تشرق من الشرق", True}, New Object() {"الحوت من الأسماك", False}}, Statements())
 
         editor.RightOrwrongQuestions_DataTableBindingSource.Position = 1
@@ -149,9 +149,9 @@ Public Class EditorTests
         Dim editor = OpenEditor()
         Dim states = Function() {editor.EditMulti.Enabled, editor.DeleteMulti.Enabled, editor.EditWORQ.Enabled, editor.DeleteWORQ.Enabled}
         Assert.Equal({False, False, False, False}, states())
-        Fill(editor, editor.AddNewMulti, {"سؤال", "نعم", "لا"})
+        Fill(editor.AddNewMulti, {"سؤال", "نعم", "لا"})
         Assert.Equal({True, True, False, False}, states())
-        Fill(editor, editor.AddNewWORQ, "عبارة", True)
+        Fill(editor.AddNewWORQ, "عبارة", True)
         Assert.Equal({True, True, True, True}, states())
         editor.Close()
     End Sub
@@ -159,7 +159,7 @@ Public Class EditorTests
     <Fact>
     Public Sub ADoubleClickOnAHeaderOpensNothingAndOnARowCellEditsThatRow()
         Dim editor = OpenEditor()
-        Fill(editor, editor.AddNewMulti, {"كم عدد أيام الأسبوع ؟", "سبعة", "خمسة"})
+        Fill(editor.AddNewMulti, {"كم عدد أيام الأسبوع ؟", "سبعة", "خمسة"})
         Dim grid = editor.Multi_Choice_Question_DataTableDataGridView
         Dim doubleClick = Sub(column As Integer, row As Integer) GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
         Dim opened = False

@@ -81,7 +81,7 @@ Public Class QuizRuleTests
     <Fact>
     Public Sub TheCountersShowThreeDigitsRightInBlueWrongInRedMirrored()
         Dim f As New QuestionForm
-        Dim shows = Function(boxes As PictureBox(), names As String()) Enumerable.Range(0, 3).All(Function(i) SameImage(boxes(i).Image, Res.ResourceManager.GetObject(names(i))))
+        Dim shows = Function(boxes As PictureBox(), names As String()) Enumerable.Range(0, 3).All(Function(i) Digit(boxes(i), names(i)))
         Dim right = {f.TruePictureBox1, f.TruePictureBox2, f.TruePictureBox3}
         Dim wrong = {f.FalsePictureBox3, f.FalsePictureBox2, f.FalsePictureBox1}
         For Each c In {New With {.Count = 7, .Digits = "007"}, New With {.Count = 42, .Digits = "042"}, New With {.Count = 123, .Digits = "123"}, New With {.Count = 1000, .Digits = "000"}}

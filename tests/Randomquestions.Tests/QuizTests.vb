@@ -46,10 +46,6 @@ Public Class QuizTests
         Return {CInt(Field(f, "TrueCounter")), CInt(Field(f, "FalseCounter"))}
     End Function
 
-    Private Shared Function Digit(ByVal box As PictureBox, ByVal name As String) As Boolean
-        Return SameImage(box.Image, Res.ResourceManager.GetObject(name))
-    End Function
-
     <Fact>
     Public Sub QuizShowsEveryQuestionOnceCountingCurrentOfTotal()
         Dim shown As New List(Of String)
@@ -97,10 +93,8 @@ Public Class QuizTests
     <Fact>
     Public Sub ResultShowsTheSentenceTheFaceAndTheStars()
         Quiz(Sub(f)
-                 Dim wrongOnce = True
                  For i = 1 To 4
-                     Pick(f, Not wrongOnce)
-                     wrongOnce = False
+                     Pick(f, i > 1)
                  Next
                  ' 3 of 4 is 75 per cent: a smile and three gold stars of five.
                  Assert.Equal("قمت بالإجابة على  3 أسئلة من أصل 4 أسئلة ", f.resultNote_Label.Text)

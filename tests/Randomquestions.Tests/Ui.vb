@@ -126,6 +126,11 @@ Public Module Ui
         Return True
     End Function
 
+    ''' <summary>Whether box shows the program's own picture of that name.</summary>
+    Public Function Digit(ByVal box As PictureBox, ByVal name As String) As Boolean
+        Return SameImage(box.Image, Random_questions.My.Resources.ResourceManager.GetObject(name))
+    End Function
+
     ''' <summary>Whether the three pieces of an answer label's button all show colour.</summary>
     Public Function Coloured(ByVal f As QuestionForm, ByVal answer As Label, ByVal colour As String) As Boolean
         Dim name = answer.Name.Replace("_Label", "")
