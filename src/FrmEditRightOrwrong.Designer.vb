@@ -90,7 +90,7 @@ Partial Class FrmEditRightOrwrong
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "سؤال متعدد الخيارات"
+        Me.Text = "سؤال صح أو خطأ"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -72,6 +72,8 @@ Public Class QuestionEditor
                 SaveDataFile()
 
             End If
+            ' A dialog closed after ShowDialog is only hidden; Dispose releases it.
+            MultiChoice_Frm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -97,6 +99,7 @@ Public Class QuestionEditor
                     Multi_Choice_Question_DataTableBindingSource.EndEdit()
                     SaveDataFile()
                 End If
+                MultiChoice_Frm.Dispose()
             Else
                 Msgx("لا يوجد سجل محدد للتحرير", MsgBoxStyle.OkOnly)
             End If
@@ -132,6 +135,7 @@ Public Class QuestionEditor
                 SaveDataFile()
 
             End If
+            WORQ_Frm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -154,6 +158,7 @@ Public Class QuestionEditor
                     SaveDataFile()
 
                 End If
+                WORQ_Frm.Dispose()
 
             Else
                 Msgx("لا يوجد سجل محدد للتحرير", MsgBoxStyle.OkOnly)

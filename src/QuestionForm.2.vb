@@ -63,8 +63,6 @@ Partial Public Class QuestionForm
             Exit Sub
         End If
         Counter += 1
-        ' Set back to True for every new question, before its panel is shown.
-        EventsIsNotLucked = True
         ' Collection is 1-based, so Counter is raised before indexing. A Counter of 0 reads item
         ' 1, and the last item is read when Counter equals Count.
         Dim _Question As Object = Questions(Counter)
@@ -79,6 +77,9 @@ Partial Public Class QuestionForm
         ProgressBarPanel.Width = ProgressBarPanel.Width + ProgressBarWidth
         ' Lets the new question, number and progress width repaint before the sound starts.
         My.Application.DoEvents()
+        ' Set back to True for every new question only now, so a click made during the last pick's
+        ' sounds, let through by DoEvents above, does not answer this one.
+        EventsIsNotLucked = True
         SoundFile.PlayRanBackSound()
     End Sub
     Private Sub MackRightOrwrongQuestion(ByVal _Question As SingelRightOrwrongQuestion)

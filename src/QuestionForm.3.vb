@@ -23,6 +23,9 @@ Partial Public Class QuestionForm
     ''' Tag decides whether this pick counts as right.
     ''' </summary>
     Private Sub First_choice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles First_choice_Label.Click, First_choice_CharLabel.Click, First_choice_PictureBox_R.Click, First_choice_PictureBox_L.Click
+        ' A click that comes while a pick is still being handled (the second click of a double-click,
+        ' or one during the sounds) answers nothing.
+        If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
         ' Assigning 0 stores False. This happens before DoEvents, so a MouseLeave during the
         ' sounds cannot repaint the result blue.
@@ -88,6 +91,7 @@ Partial Public Class QuestionForm
     ''' Same flow as First_choice_Click, for the second option button.
     ''' </summary>
     Private Sub Second_choice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Second_choice_Label.Click, Second_choice_CharLabel.Click, Second_choice_PictureBox_R.Click, Second_choice_PictureBox_L.Click
+        If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
         Me.EventsIsNotLucked = 0
 
@@ -146,6 +150,7 @@ Partial Public Class QuestionForm
     ''' Tag.
     ''' </summary>
     Private Sub Right_Anser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Right_Anser_Label.Click, Right_Anser_PictureBox_R.Click, Right_Anser_PictureBox_L.Click
+        If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
         Me.EventsIsNotLucked = 0
 
@@ -202,6 +207,7 @@ Partial Public Class QuestionForm
     ''' right.
     ''' </summary>
     Private Sub wrong_Label_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wrong_Anser_Label.Click, Wrong_Anser_PictureBox_R.Click, Wrong_Anser_PictureBox_L.Click
+        If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
         Me.EventsIsNotLucked = 0
 

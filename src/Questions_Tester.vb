@@ -132,6 +132,8 @@ Public Class Questions_Tester
         QuestionForm.PercentageInfo_TableLayoutPanel.Left = (QuestionForm.ResultContainerPanel.Width - QuestionForm.PercentageInfo_TableLayoutPanel.Width) / 2
         ' Blocks until the quiz form closes.
         QuestionForm.ShowDialog()
+        ' A closed modal form is only hidden, so its handles and pictures are released here.
+        QuestionForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -156,6 +158,9 @@ Public Class Questions_Tester
                 Exit Function
             End If
 
+            ' A second start on the same tester loads the bank afresh instead of adding it again.
+            Multi_Choice_Question_Collection.Clear()
+            RightOrwrongQuestions_Collection.Clear()
             For Each singelQuestion As QuestionDataSet.Multi_Choice_Question_DataTableRow In Data_Set.Multi_Choice_Question_DataTable.Rows
                 Dim Q As New SingelMulti_Choice_Question(singelQuestion.QuestionText, singelQuestion.Right_Anser, singelQuestion.Wrong_Anser)
                 Multi_Choice_Question_Collection.Add(Q)

@@ -91,6 +91,38 @@ Public Class QuizTests
     End Sub
 
     <Fact>
+    Public Sub AClickWhileAPickIsHandledAnswersNothing()
+        Quiz(Sub(f)
+                 ' The second click of a double-click comes in while the pick lets the screen repaint.
+                 f.BeginInvoke(New Action(Sub() Pick(f, True)))
+                 Pick(f, True)
+                 Assert.Equal({1, 0}, Counters(f))
+                 Assert.Equal("2", f.CurrentQ_Label.Text)
+                 ' A click made during the sounds waits in the queue until the next question is up.
+                 Dim queued = False
+                 AddHandler f.CurrentQ_Label.TextChanged, Sub()
+                                                              If queued Then Return
+                                                              queued = True
+                                                              f.BeginInvoke(New Action(Sub() Pick(f, True)))
+                                                          End Sub
+                 Pick(f, True)
+                 Assert.Equal({2, 0}, Counters(f))
+                 Assert.Equal("3", f.CurrentQ_Label.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASecondStartOnTheSameTesterShowsTheBankOnce()
+        Dim tester As New Questions_Tester
+        For round = 1 To 2
+            Within(Of QuestionForm)(Sub(f)
+                                        Assert.Equal(4, f.Questions.Count)
+                                        f.Close()
+                                    End Sub, AddressOf tester.StartQuestion)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ResultShowsTheSentenceTheFaceAndTheStars()
         Quiz(Sub(f)
                  For i = 1 To 4
