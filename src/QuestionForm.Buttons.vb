@@ -27,9 +27,9 @@ Partial Public Class QuestionForm
         ' or one during the sounds) answers nothing.
         If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
-        ' Assigning 0 stores False. This happens before DoEvents, so a MouseLeave during the
-        ' sounds cannot repaint the result blue.
-        Me.EventsIsNotLucked = 0
+        ' This happens before DoEvents, so a MouseLeave during the sounds cannot repaint the result
+        ' blue.
+        Me.EventsIsNotLucked = False
 
 
         If First_choice_Label.Tag = True Then
@@ -93,7 +93,7 @@ Partial Public Class QuestionForm
     Private Sub Second_choice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Second_choice_Label.Click, Second_choice_CharLabel.Click, Second_choice_PictureBox_R.Click, Second_choice_PictureBox_L.Click
         If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
-        Me.EventsIsNotLucked = 0
+        Me.EventsIsNotLucked = False
 
 
         If Second_choice_Label.Tag = True Then
@@ -152,7 +152,7 @@ Partial Public Class QuestionForm
     Private Sub Right_Anser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Right_Anser_Label.Click, Right_Anser_PictureBox_R.Click, Right_Anser_PictureBox_L.Click
         If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
-        Me.EventsIsNotLucked = 0
+        Me.EventsIsNotLucked = False
 
         If Right_Anser_Label.Tag = True Then
 
@@ -209,7 +209,7 @@ Partial Public Class QuestionForm
     Private Sub wrong_Label_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wrong_Anser_Label.Click, Wrong_Anser_PictureBox_R.Click, Wrong_Anser_PictureBox_L.Click
         If Me.EventsIsNotLucked = False Then Exit Sub
         Me.SoundFile.SoundPlayer.volume = 20
-        Me.EventsIsNotLucked = 0
+        Me.EventsIsNotLucked = False
 
         If Wrong_Anser_Label.Tag = True Then
             Me.TrueCounter = Me.TrueCounter + 1
@@ -293,9 +293,9 @@ Partial Public Class QuestionForm
     ''' running.
     ''' </summary>
     Private Function GetRandomNumber() As Integer
-        Dim Loop_Cartoll As Boolean = 0
+        Dim Loop_Cartoll As Boolean = False
         Dim Rndm As Integer
-        While Loop_Cartoll = 0
+        While Loop_Cartoll = False
 
             ' GCounter reaches 2 when the previous call already repeated Last, which rejects
             ' another repeat. A differing draw resets it to 0.
@@ -304,10 +304,10 @@ Partial Public Class QuestionForm
             If Last <> Rndm Then
                 GCounter = 0
                 Last = Rndm
-                Loop_Cartoll = 1
+                Loop_Cartoll = True
             ElseIf GCounter <= 1 Then
                 Last = Rndm
-                Loop_Cartoll = 1
+                Loop_Cartoll = True
             End If
         End While
         Return Rndm
