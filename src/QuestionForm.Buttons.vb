@@ -42,15 +42,11 @@ Partial Public Class QuestionForm
             ' colour change would appear only after both sounds.
             My.Application.DoEvents()
 
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Right_Anser
             ' WaitToComplete plays the two sounds one after the other. The next question waits
             ' until both have ended.
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Right_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Applause
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Applause, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
         Else
@@ -60,13 +56,9 @@ Partial Public Class QuestionForm
             ChangeButtobColor(ButtonColor.Red, Me.First_choice_PictureBox_L, Me.First_choice_S_Back_Panel, Me.First_choice_PictureBox_R)
 
             My.Application.DoEvents()
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Wrong_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Wrong_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Aah
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Aah, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
         End If
@@ -102,13 +94,9 @@ Partial Public Class QuestionForm
             ChangeButtobColor(ButtonColor.Green, Me.Second_choice_PictureBox_L, Me.Second_choice_S_Back_Panel, Me.Second_choice_PictureBox_R)
 
             My.Application.DoEvents()
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Right_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Right_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Applause
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Applause, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
 
@@ -119,13 +107,9 @@ Partial Public Class QuestionForm
 
             ChangeButtobColor(ButtonColor.Red, Me.Second_choice_PictureBox_L, Me.Second_choice_S_Back_Panel, Me.Second_choice_PictureBox_R)
             My.Application.DoEvents()
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Wrong_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Wrong_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Aah
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Aah, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
 
@@ -162,13 +146,9 @@ Partial Public Class QuestionForm
             ChangeButtobColor(ButtonColor.Green, Me.Right_Anser_PictureBox_L, Me.Right_Anser_S_Back_Panel, Me.Right_Anser_PictureBox_R)
             My.Application.DoEvents()
 
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Right_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Right_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Applause
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Applause, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
         Else
@@ -177,13 +157,9 @@ Partial Public Class QuestionForm
 
             ChangeButtobColor(ButtonColor.Red, Me.Right_Anser_PictureBox_L, Me.Right_Anser_S_Back_Panel, Me.Right_Anser_PictureBox_R)
             My.Application.DoEvents()
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Wrong_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Wrong_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Aah
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Aah, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
 
@@ -218,13 +194,9 @@ Partial Public Class QuestionForm
 
             My.Application.DoEvents()
 
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Right_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Right_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Applause
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Applause, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
         Else
@@ -234,13 +206,9 @@ Partial Public Class QuestionForm
             ChangeButtobColor(ButtonColor.Red, Me.Wrong_Anser_PictureBox_L, Me.Wrong_Anser_S_Back_Panel, Me.Wrong_Anser_PictureBox_R)
             My.Application.DoEvents()
 
-            Dim strm1 As System.IO.Stream
-            strm1 = My.Resources.Resources.Wrong_Anser
-            My.Computer.Audio.Play(strm1, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Wrong_Anser, AudioPlayMode.WaitToComplete)
 
-            Dim strm2 As System.IO.Stream
-            strm2 = My.Resources.Resources.Aah
-            My.Computer.Audio.Play(strm2, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Aah, AudioPlayMode.WaitToComplete)
 
             GetNextQuestion()
 

@@ -39,9 +39,9 @@ Public Class SoundFiles
     Private Function ResourcePath(ByVal FileName As String) As String
         Return My.Computer.FileSystem.CombinePath(SoundDir, FileName)
     End Function
-    Private Sub WriteSoundFile(ByVal FilePath As String, ByVal FileData As Object)
+    Private Sub WriteSoundFile(ByVal FilePath As String, ByVal FileData As Byte())
         Try
-            My.Computer.FileSystem.WriteAllBytes(FilePath, DirectCast(FileData, Byte()), False)
+            My.Computer.FileSystem.WriteAllBytes(FilePath, FileData, False)
             QuestionMusicBack.Add(FilePath)
         Catch ex As Exception
             Msg.Msgx("حدث خطأ أثناء فتح ملفات الصوت" + vbNewLine + ex.Message, MsgBoxStyle.Critical)

@@ -99,13 +99,11 @@ Public Class SoundPlayer
     End Sub
 
     Public Sub Play(ByVal pCommand As String)
-        Dim i As String
         ' Every play reopens the file, so it starts from the beginning and any earlier volume
         ' setting is lost.
-        i = "play " + FileAlias + " " + pCommand
         close()
         open()
-        retVal = mciSendString(i, 0, 0, 0)
+        retVal = mciSendString("play " + FileAlias + " " + pCommand, 0, 0, 0)
     End Sub
     Public Sub Play(Optional ByVal repate As Boolean = False)
         If repate Then
