@@ -3,7 +3,7 @@ Imports System.IO.File
 Public Class QuestionEditor
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub QuestionEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'تهيئة نوع الواجهة
 
         RightOrwrongQuestions_DataTableBindingNavigator.Visible = True
@@ -54,7 +54,7 @@ Public Class QuestionEditor
     End Sub
 
 
-    Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewMulti.Click
+    Private Sub AddNewMulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewMulti.Click
         Try
             Dim MultiChoice_Frm As New FrmEditMultiChoice
             If MultiChoice_Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -109,7 +109,7 @@ Public Class QuestionEditor
 
     End Sub
 
-    Private Sub BindingNavigatorDeleteItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMulti.Click
+    Private Sub DeleteMulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMulti.Click
         Try
             If Msgx("سيتم حذف السجل المحدد نهائياً" & vbNewLine & vbNewLine & " هل أنت متأكد ؟؟", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Unlike the true/false delete, this path does not check Current. It relies on
@@ -122,7 +122,7 @@ Public Class QuestionEditor
         End Try
     End Sub
 
-    Private Sub AddNewItemToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewWORQ.Click
+    Private Sub AddNewWORQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewWORQ.Click
         Try
             Dim WORQ_Frm As New FrmEditRightOrwrong
             If WORQ_Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -168,7 +168,7 @@ Public Class QuestionEditor
         End Try
     End Sub
 
-    Private Sub DeleteCurrentItemToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteWORQ.Click
+    Private Sub DeleteWORQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteWORQ.Click
         Try
             Dim drv As DataRowView = CType(RightOrwrongQuestions_DataTableBindingSource.Current, DataRowView)
             If drv IsNot Nothing Then
@@ -184,9 +184,9 @@ Public Class QuestionEditor
     End Sub
 
     Private Sub OpenTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenTestFrm1.Click, OpenTestFrm2.Click
-        Dim TestFrm As New Questions_Tester
+        Dim MyTester As New Questions_Tester
         ' A new tester window is created on each click, from either tab.
-        TestFrm.StartQuestion()
+        MyTester.StartQuestion()
     End Sub
 
     ''' <summary>
